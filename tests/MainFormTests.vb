@@ -70,9 +70,9 @@ Public Class MainFormTests
     <Fact>
     Public Sub SplitCapturesNumberTheEntriesAndKeepCounting()
         Click("StartButton")
-        Pump(150)
+        Pump(300)
         Click("CaptureButton")
-        Pump(150)
+        Pump(100)
         Click("CaptureButton")
 
         Dim list = Entries()
