@@ -60,11 +60,11 @@ Public Class Form1
         Second2.Text = GetChar(String.Format("{0:00}", ts.Seconds), 1)
         Minute1.Text = GetChar(String.Format("{0:00}", ts.Minutes), 2)
         Minute2.Text = GetChar(String.Format("{0:00}", ts.Minutes), 1)
-        ' Hours is only the hour part of the TimeSpan (0 to 23), so whole days never show.
-        Hour1.Text = GetChar(String.Format("{0:00}", ts.Hours), 2)
-        Hour2.Text = GetChar(String.Format("{0:00}", ts.Hours), 1)
+        ' Whole hours, days included, so the two hour digits count up to 99.
+        Hour1.Text = GetChar(String.Format("{0:00}", ts.Days * 24 + ts.Hours), 2)
+        Hour2.Text = GetChar(String.Format("{0:00}", ts.Days * 24 + ts.Hours), 1)
 
-        If ts.Hours = 100 Then
+        If ts.TotalHours >= 100 Then
             stopWatch.Reset()
             stopWatch.Start()
         End If
@@ -121,7 +121,7 @@ Public Class Form1
     Private Sub CaptureButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaptureButton.Click
 
         ts = stopWatch.Elapsed
-        TimingListBox.Items.Add(String.Format("{0:000}", timingListBoxValue) & ".          " & String.Format("{0:00}", ts.Hours) & "     :     " & _
+        TimingListBox.Items.Add(String.Format("{0:000}", timingListBoxValue) & ".          " & String.Format("{0:00}", ts.Days * 24 + ts.Hours) & "     :     " & _
                 String.Format("{0:00}", ts.Minutes) & "     :     " & String.Format("{0:00}", ts.Seconds) & "  .  " & String.Format("{0:00}", ts.Milliseconds \ 10))
         SaveButton.Enabled = True
         ' This assumes the last item is selected, or nothing (-1) when the list is empty, so the

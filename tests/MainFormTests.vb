@@ -131,6 +131,53 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub ResetAndSaveWaitForTheSaveInProgress()
+        Click("StartButton")
+        Click("CaptureButton")
+        Click("StartButton")
+        Click("SaveButton")
+        Click("StartButton")
+        Click("CaptureButton")
+        Dim resetWhileSaving = Ctl("ResetButton").Enabled
+        Dim saveWhileSaving = Ctl("SaveButton").Enabled
+        Pump(5000, Function() Entries().Length = 1)
+
+        Assert.False(resetWhileSaving)
+        Assert.False(saveWhileSaving)
+        Assert.StartsWith("002.", Entries()(0))
+        Assert.True(Ctl("ResetButton").Enabled)
+        Assert.True(Ctl("SaveButton").Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub SaveThatCannotWriteSaysSoAndKeepsTheEntries()
+        IO.File.Delete(SavePath)
+        IO.Directory.CreateDirectory(SavePath)
+        Dim shown As String = Nothing
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
+                                        shown = box.Text
+                                        box.Close()
+                                    Next
+                                End Sub
+        Try
+            closer.Start()
+            Click("StartButton")
+            Click("CaptureButton")
+            Click("SaveButton")
+            Pump(5000, Function() Ctl("ResetButton").Enabled)
+        Finally
+            closer.Dispose()
+            IO.Directory.Delete(SavePath)
+        End Try
+
+        Assert.Equal(form.Text, shown)
+        Assert.Single(Entries())
+        Assert.True(Ctl("SaveButton").Enabled)
+    End Sub
+
+    <Fact>
     Public Sub ResetClearsDigitsListAndNumbering()
         Click("StartButton")
         Pump(200)
