@@ -10,7 +10,7 @@ Public Class MainForm
     Dim timingListBoxValue As UInt16 = 1
 
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = My.Application.Info.AssemblyName + " " + My.Application.Info.Version.Major.ToString() + "." + My.Application.Info.Version.Minor.ToString
         Dim emailLinkLabelToolTip As New ToolTip
         emailLinkLabelToolTip.SetToolTip(EmailLinkLabel, "Copy to clipboard")
@@ -57,9 +57,9 @@ Public Class MainForm
         Minute2.Text = GetChar(minuteString, 1)
 
         ' Whole hours, days included, so the two hour digits count up to 99.
-        Dim HourString As String = String.Format("{0:00}", ts.Days * 24 + ts.Hours)
-        Hour1.Text = GetChar(HourString, 2)
-        Hour2.Text = GetChar(HourString, 1)
+        Dim hourString As String = String.Format("{0:00}", ts.Days * 24 + ts.Hours)
+        Hour1.Text = GetChar(hourString, 2)
+        Hour2.Text = GetChar(hourString, 1)
 
         If ts.TotalHours >= 100 Then
             stopWatch.Reset()
@@ -149,26 +149,26 @@ Public Class MainForm
         timingListBoxEndNum = TimingListBox.Items.Count - 1
 
         Dim workerThread As New Thread(Sub()
-                                           Dim lineWrite(0 To 9) As String
-                                           lineWrite(0) = (My.Application.Info.DirectoryPath.ToString)
+                                           Dim savePathParts(0 To 9) As String
+                                           savePathParts(0) = (My.Application.Info.DirectoryPath.ToString)
                                            ' This builds "<program folder>\<Title>
                                            ' <year>-<month>-<day>.txt" with no zero padding on
                                            ' month or day.
-                                           lineWrite(1) = "\"
-                                           lineWrite(2) = My.Application.Info.Title
-                                           lineWrite(3) = " "
-                                           lineWrite(4) = Today.Year.ToString
-                                           lineWrite(5) = "-"
-                                           lineWrite(6) = Today.Month.ToString
-                                           lineWrite(7) = "-"
-                                           lineWrite(8) = Today.Day.ToString
-                                           lineWrite(9) = ".txt"
+                                           savePathParts(1) = "\"
+                                           savePathParts(2) = My.Application.Info.Title
+                                           savePathParts(3) = " "
+                                           savePathParts(4) = Today.Year.ToString
+                                           savePathParts(5) = "-"
+                                           savePathParts(6) = Today.Month.ToString
+                                           savePathParts(7) = "-"
+                                           savePathParts(8) = Today.Day.ToString
+                                           savePathParts(9) = ".txt"
 
                                            ' Append mode: every save adds a new block to that
                                            ' day's file.
                                            Dim saveError As Exception = Nothing
                                            Try
-                                               Using sw As New System.IO.StreamWriter(String.Concat(lineWrite), True)
+                                               Using sw As New System.IO.StreamWriter(String.Concat(savePathParts), True)
                                                    sw.WriteLine(Environment.NewLine)
 
                                                    sw.WriteLine("--------------------------------------------------------------------------------")
