@@ -148,13 +148,13 @@ Public Class Form1
         Dim horizontalBar As String = "--------------------------------------------------------------------------------"
 
         ' The folder is created first because the writer will not create missing directories.
-        If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\aStopwatch") Then
-            System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\aStopwatch")
+        If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\aStopwatch") Then
+            System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\aStopwatch")
         End If
 
         ' The True flag appends, so every save on the same day goes into one file. Month and day
         ' are not zero-padded (March is "-3-").
-        Using writer As New System.IO.StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\aStopwatch\" & My.Application.Info.Title & " " & Today.Year.ToString & "-" & Today.Month.ToString & "-" & Today.Day.ToString & ".txt", True)
+        Using writer As New System.IO.StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\aStopwatch\" & My.Application.Info.Title & " " & Today.Year.ToString & "-" & Today.Month.ToString & "-" & Today.Day.ToString & ".txt", True)
             ' Writing a NewLine through WriteLine gives two line breaks, which separates this
             ' block from earlier ones in the file.
             writer.WriteLine(System.Environment.NewLine)

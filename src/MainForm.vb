@@ -42,7 +42,7 @@ Public Class MainForm
 
         ' GetChar is 1-based. For 347 ms the value is 34, so Centisecond1 shows the tens "3" and
         ' Centisecond2 the ones "4".
-        Dim centisecondString As String = String.Format("{0:00}", (ts.Milliseconds \ 10))
+        Dim centisecondString As String = String.Format("{0:00}", ts.Milliseconds \ 10)
         Centisecond2.Text = GetChar(centisecondString, 2)
         Centisecond1.Text = GetChar(centisecondString, 1)
 
@@ -150,7 +150,7 @@ Public Class MainForm
 
         Dim workerThread As New Thread(Sub()
                                            Dim savePathParts(0 To 9) As String
-                                           savePathParts(0) = (My.Application.Info.DirectoryPath.ToString)
+                                           savePathParts(0) = My.Application.Info.DirectoryPath
                                            ' This builds "<program folder>\<Title>
                                            ' <year>-<month>-<day>.txt" with no zero padding on
                                            ' month or day.
