@@ -143,7 +143,7 @@ Public Class Form1
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
-        Dim timingListBoxItems As String
+        Dim timingListBoxItem As String
         Dim usedSuffix As String = " was used."
         Dim horizontalBar As String = "--------------------------------------------------------------------------------"
 
@@ -170,8 +170,8 @@ Public Class Form1
             writer.WriteLine(horizontalBar)
             writer.WriteLine("Timing List")
             writer.WriteLine(horizontalBar)
-            For Each timingListBoxItems In TimingListBox.Items
-                writer.WriteLine(System.Environment.NewLine & timingListBoxItems)
+            For Each timingListBoxItem In TimingListBox.Items
+                writer.WriteLine(System.Environment.NewLine & timingListBoxItem)
             Next
             writer.WriteLine(System.Environment.NewLine & horizontalBar & System.Environment.NewLine & System.Environment.NewLine)
         End Using
